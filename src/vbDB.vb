@@ -4,7 +4,7 @@ Public Class vbDB
 
     Private connStr As String = ""
 
-    Public Function gTCONNECTION()
+    Public Function GetConnection()
 
         Dim sql As String = " select Path from DBPath"
         Dim dta As OleDbDataAdapter
@@ -19,12 +19,12 @@ Public Class vbDB
         dta.Dispose()
     End Function
 
-    Public Function gETdATA(ByVal QUERY As String) As DataTable
+    Public Function GetData(ByVal QUERY As String) As DataTable
         Dim dta As OleDbDataAdapter
         Dim dtb As DataTable
 
         ' Sets connStr from the settings form, so it must run before the adapter below is built.
-        Call gTCONNECTION()
+        Call GetConnection()
 
         Dim conn As New OleDbConnection(connStr)
         dtb = New DataTable
