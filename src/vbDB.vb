@@ -12,7 +12,6 @@ Public Class vbDB
         dtb = New DataTable
         ' Host "PC1" gives Data Source=\\PC1\DB\servay.mdb.
         connStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" & DBPath.txtDBPath.Text & "\DB\servay.mdb"
-        Dim conn As New OleDbConnection(connStr)
         dta = New OleDbDataAdapter(sql, connStr)
         ' Fill throws if the share or file cannot be reached.
         dta.Fill(dtb)
@@ -26,7 +25,6 @@ Public Class vbDB
         ' Sets connStr from the settings form, so it must run before the adapter below is built.
         Call GetConnection()
 
-        Dim conn As New OleDbConnection(connStr)
         dtb = New DataTable
         dta = New OleDbDataAdapter(QUERY, connStr)
         dta.Fill(dtb)

@@ -1,12 +1,6 @@
 ' Stands in for the Jet OLE DB provider, which Mono lacks: the share \\HOST\DB\servay.mdb is the SQLite file HOST/DB/servay.mdb under the current directory.
 Namespace Global.System.Data.OleDb
 
-    Public Class OleDbConnection
-
-        Public Sub New(ByVal connectionString As String)
-        End Sub
-    End Class
-
     Public Class OleDbDataAdapter
 
         Private adapter As Mono.Data.Sqlite.SqliteDataAdapter
